@@ -405,6 +405,7 @@ fuera1:
             WindowState = FormWindowState.Normal
         ElseIf e.ClickedItem.Name = MenuHerramientas.Items.Count - 1 Then
             ' Salir
+            Icono.Dispose()
             Application.Exit()
         Else
             ' Ejecutar la herramienta seleccionada
