@@ -11,14 +11,16 @@ Public Class Hackceso_Directo
         If UBound(Process.GetProcessesByName(Process.GetCurrentProcess().ProcessName)) > 0 Then
             ' UBound greater than 0 means the array holds two or more processes with this name,
             ' this one included.
+            Icono.Dispose()
             Application.Exit()
+            Exit Sub
         End If
 
         ' Si el archivo de datos no existe, crear uno vacío.
         If Dir("herramientas.ini") = "" Then File.Create("herramientas.ini").Close()
 
-        ' Cargar el contenido del archivo en el arreglo global Lineas().
-        Lineas = File.ReadAllLines("herramientas.ini")
+        ' Cargar el contenido del archivo en el arreglo global Lineas(), sin las líneas en blanco.
+        Lineas = Array.FindAll(File.ReadAllLines("herramientas.ini"), Function(l) Trim(l) <> "")
         ' Establecer el tamaño que tendrán los arreglos Nombres() y Rutas()
         ReDim Nombres(Lineas.Length - 1)
         ' Nombres and Rutas are sized to match Lineas one to one. An empty file gives ReDim(-1),
@@ -28,11 +30,10 @@ Public Class Hackceso_Directo
         ' Cargar ambos arreglos con los datos de herramientas.ini
         Dim i As Integer = 0
         For Each linea As String In Lineas
-            ' Every line must contain "=", or index (1) throws. The name is the text before the
-            ' first "=" and the path is the text up to the next "=". For example, "Notas=C:\n.exe"
-            ' gives "Notas" and "C:\n.exe".
+            ' The name is the text before the first "=" and the path is all the text after it. For
+            ' example, "Notas=C:\n.exe" gives "Notas" and "C:\n.exe". A line without "=" is both.
             Nombres(i) = linea.Split("="c)(0)
-            Rutas(i) = linea.Split("="c)(1)
+            Rutas(i) = linea.Substring(linea.IndexOf("="c) + 1)
             i += 1
         Next
 
@@ -42,7 +43,7 @@ Public Class Hackceso_Directo
         MenuHerramientas.Items.Clear()
 
         ' La fuente del Menú Desplegable
-        Dim Fuente As New Font("Segoe UI", 9, FontStyle.Bold, GraphicsUnit.Point)
+        Static Fuente As New Font("Segoe UI", 9, FontStyle.Bold, GraphicsUnit.Point)
         ' La entrada Editar Herramientas del Menú Desplegable
         MenuHerramientas.Items.Add("Editar Herramientas").Font = Fuente
         ' Usamos un ciclo for para cargar todas las entradas en los controles.
@@ -300,8 +301,7 @@ fuera1:
             Rutas(Herramientas.SelectedIndex) = temp2
             Rutas(Herramientas.SelectedIndex - 1) = Actual2
 
-            ' Lineas is rebuilt from Nombres and Rutas. Any text after a second "=" in a line is
-            ' dropped when the file is written.
+            ' Lineas is rebuilt from Nombres and Rutas.
             For i As Integer = 0 To Lineas.Length - 1
                 Lineas(i) = Nombres(i) & "=" & Rutas(i)
             Next
